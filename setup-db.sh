@@ -3,7 +3,12 @@
 # and their table "tbl contacts", each only when missing.
 set -e
 cd "$(dirname "$0")"
-service postgresql start >/dev/null
+# A server killed just before (a session that stopped) holds its lock files for some seconds.
+for attempt in 1 2 3 4 5 6 7 8 9 10; do
+    service postgresql start >/dev/null && break
+    [ "$attempt" -lt 10 ] || exit 1
+    sleep 2
+done
 until pg_isready -q -h localhost; do sleep 1; done
 as_postgres() { (cd / && runuser -u postgres -- psql -qAt -v ON_ERROR_STOP=1 "$@"); }
 [ "$(as_postgres -c "SELECT 1 FROM pg_roles WHERE rolname = 'ucontacts'")" = 1 ] ||
